@@ -1,0 +1,14 @@
+Public Class ConfirmID
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+        ' A disposed dialog cannot be shown again.
+        MyBase.Dispose()
+    End Sub
+
+    Private Sub BtnIDProceed_Click(sender As Object, e As EventArgs) Handles btnIDProceed.Click
+        ' Hidden rather than closed, so this dialog stays alive.
+        Hide()
+
+        Dim k As New RegisteredPlayersForm
+        k.Show()
+    End Sub
+End Class
