@@ -7,6 +7,8 @@ Public Class ConfirmID
     Private Sub BtnIDProceed_Click(sender As Object, e As EventArgs) Handles btnIDProceed.Click
         ' Hidden rather than closed, so this dialog stays alive.
         Hide()
+        ' Mono keeps a hidden dialog modal until its DialogResult is set.
+        DialogResult = DialogResult.OK
 
         Dim k As New RegisteredPlayersForm
         k.Show()

@@ -12,6 +12,7 @@ Public Class RegisteredPlayersForm
         Dim register As New RegisterPlayerForm
         ' Modal: blocks until the registration form closes.
         register.ShowDialog(Me)
+        Me.PlayersTableAdapter.Fill(Me.PlayerdbDataSet2.players)
 
     End Sub
 
