@@ -91,6 +91,7 @@ Public Class JobTests
         Dim start = ShownStartFrm()
         For Each logo In start.clubIconPanel.Controls.OfType(Of Bunifu.Framework.UI.BunifuImageButton)()
             Assert.NotNull(Answer(Of ConfirmID)(Sub() Click(logo), Sub(d) d.btnCancel.PerformClick()))
+            Assert.True(start.Enabled)
         Next
         start.Dispose()
     End Sub
@@ -103,6 +104,7 @@ Public Class JobTests
         Dim dialog = Answer(Of ConfirmID)(Sub() start.btnProceed.PerformClick(), Sub(d) d.btnCancel.PerformClick())
         Assert.NotNull(dialog)
         Assert.True(dialog.IsDisposed)
+        Assert.True(start.Enabled)
         start.Dispose()
     End Sub
 
@@ -174,7 +176,7 @@ Public Class JobTests
         Next
         Click(register.lblClose)
         Assert.False(register.Visible)
-        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM players WHERE firstName = 'Yaw'")))
+        Assert.Equal(0L, CLng(Sql("SELECT COUNT(*) FROM players WHERE firstName = 'Yaw' AND " & TestIDs)))
         register.Dispose()
     End Sub
 End Class
