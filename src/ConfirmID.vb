@@ -6,7 +6,7 @@ Public Class ConfirmID
     End Sub
 
     Private Sub BtnIDProceed_Click(sender As Object, e As EventArgs) Handles btnIDProceed.Click
-        ' Hidden rather than closed, so this dialog stays alive.
+        ' Hidden rather than closed; StartFrm disposes it once ShowDialog returns.
         Hide()
         ' Mono keeps a hidden dialog modal until its DialogResult is set.
         DialogResult = DialogResult.OK

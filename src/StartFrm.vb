@@ -20,6 +20,7 @@ Public Class StartFrm
 
         Dim f2 As New ConfirmID
         f2.ShowDialog(Me)
+        f2.Dispose()
     End Sub
 
     ''' <summary>
@@ -43,6 +44,7 @@ Public Class StartFrm
     Private Sub BtnProceed_Click(sender As Object, e As EventArgs) Handles btnProceed.Click
         Dim form2 As New ConfirmID
         form2.ShowDialog(Me)
+        form2.Dispose()
     End Sub
 
     Private Sub CmbSelectClub_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSelectClub.SelectedIndexChanged

@@ -114,7 +114,7 @@ Public Class JobTests
         Dim start = ShownStartFrm()
         Dim dialog = Answer(Of ConfirmID)(Sub() Click(start.btnAduanaStars), Sub(d) d.btnIDProceed.PerformClick())
         Assert.False(dialog.Visible)
-        Assert.False(dialog.IsDisposed)
+        Assert.True(dialog.IsDisposed)
         Assert.True(start.Enabled)
         Dim players = Application.OpenForms.OfType(Of RegisteredPlayersForm)().Last()
         Dim rows = players.dgvRegistered.Rows.Cast(Of DataGridViewRow)().ToList()
