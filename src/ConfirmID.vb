@@ -1,5 +1,5 @@
 Public Class ConfirmID
-    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
+    Private Sub BtnCancel_Click(sender As Object, e As EventArgs) Handles btnCancel.Click
         DialogResult = DialogResult.Cancel
         ' A disposed dialog cannot be shown again.
         MyBase.Dispose()

@@ -17,7 +17,7 @@ Public Class RegisteredPlayersForm
     End Sub
 
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles lblClose.Click
+    Private Sub LblClose_Click(sender As Object, e As EventArgs) Handles lblClose.Click
         Me.Dispose()
         Me.Close()
     End Sub

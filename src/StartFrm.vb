@@ -15,7 +15,7 @@ Public Class StartFrm
     ''' All eighteen logo buttons share this handler and never read sender, so every club opens the
     ''' same dialog without passing which club was picked.
     ''' </summary>
-    Private Sub BunifuImageButton1_Click(sender As Object, e As EventArgs) Handles btnAduanaStars.Click, btnAsanteKotoko.Click, btnBechemUnited.Click, btnTechimanElevenWonders.Click, btnHeartsOfOak.Click, btnGreatOlympicsFC.Click, btnKingFaisal.Click, btnLegonCities.Click, btnLibertyProfessionals.Click, btnEbusuaDwarfs.Click, btnMedeama.Click, btnElminaSharks.Click, btnWafa.Click, btnKarelaUnited.Click, btnInterAllies.Click, btnDreamsFC.Click, btnBerekumChelsea.Click, btnAshantiGold.Click
+    Private Sub ClubLogo_Click(sender As Object, e As EventArgs) Handles btnAduanaStars.Click, btnAsanteKotoko.Click, btnBechemUnited.Click, btnTechimanElevenWonders.Click, btnHeartsOfOak.Click, btnGreatOlympicsFC.Click, btnKingFaisal.Click, btnLegonCities.Click, btnLibertyProfessionals.Click, btnEbusuaDwarfs.Click, btnMedeama.Click, btnElminaSharks.Click, btnWafa.Click, btnKarelaUnited.Click, btnInterAllies.Click, btnDreamsFC.Click, btnBerekumChelsea.Click, btnAshantiGold.Click
 
 
         Dim f2 As New ConfirmID
