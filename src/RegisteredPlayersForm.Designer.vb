@@ -46,7 +46,7 @@ Partial Class RegisteredPlayersForm
         Me.BunifuElipse2 = New Bunifu.Framework.UI.BunifuElipse(Me.components)
         Me.BunifuElipse3 = New Bunifu.Framework.UI.BunifuElipse(Me.components)
         Me.lblClose = New System.Windows.Forms.Label()
-        Me.Label4 = New System.Windows.Forms.Label()
+        Me.lblMinimise = New System.Windows.Forms.Label()
         CType(Me.dgvRegistered, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PlayersBindingSource, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.PlayerdbDataSet2, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -234,19 +234,19 @@ Partial Class RegisteredPlayersForm
         Me.lblClose.TabIndex = 12
         Me.lblClose.Text = "x"
         '
-        'Label4
+        'lblMinimise
         '
-        Me.Label4.AutoSize = True
-        Me.Label4.BackColor = System.Drawing.Color.Transparent
-        Me.Label4.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Label4.Font = New System.Drawing.Font("Arial Black", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label4.Location = New System.Drawing.Point(1008, -8)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(22, 27)
-        Me.Label4.TabIndex = 13
-        Me.Label4.Text = "_"
-        Me.Label4.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.lblMinimise.AutoSize = True
+        Me.lblMinimise.BackColor = System.Drawing.Color.Transparent
+        Me.lblMinimise.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lblMinimise.Font = New System.Drawing.Font("Arial Black", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblMinimise.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.lblMinimise.Location = New System.Drawing.Point(1008, -8)
+        Me.lblMinimise.Name = "lblMinimise"
+        Me.lblMinimise.Size = New System.Drawing.Size(22, 27)
+        Me.lblMinimise.TabIndex = 13
+        Me.lblMinimise.Text = "_"
+        Me.lblMinimise.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         '
         'RegisteredPlayersForm
         '
@@ -255,7 +255,7 @@ Partial Class RegisteredPlayersForm
         Me.BackgroundImage = My.Resources.Resources.bkg
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ClientSize = New System.Drawing.Size(1075, 610)
-        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.lblMinimise)
         Me.Controls.Add(Me.lblClose)
         Me.Controls.Add(Me.btnUpdateInfo)
         Me.Controls.Add(Me.btnRegisterPlayer)
@@ -297,5 +297,5 @@ Partial Class RegisteredPlayersForm
     Friend WithEvents BunifuElipse2 As Bunifu.Framework.UI.BunifuElipse
     Friend WithEvents BunifuElipse3 As Bunifu.Framework.UI.BunifuElipse
     Friend WithEvents lblClose As Label
-    Friend WithEvents Label4 As Label
+    Friend WithEvents lblMinimise As Label
 End Class

@@ -53,13 +53,13 @@ Partial Class StartFrm
         Me.PlayerdbDataSet3 = New VeldaTor.playerdbDataSet3()
         Me.Label2 = New System.Windows.Forms.Label()
         Me.btnShowClubLogo = New Bunifu.Framework.UI.BunifuFlatButton()
-        Me.Label1 = New System.Windows.Forms.Label()
+        Me.lblClose = New System.Windows.Forms.Label()
         Me.BunifuElipse2 = New Bunifu.Framework.UI.BunifuElipse(Me.components)
         Me.PictureBox2 = New System.Windows.Forms.PictureBox()
         Me.PictureBox1 = New System.Windows.Forms.PictureBox()
         Me.BunifuElipse3 = New Bunifu.Framework.UI.BunifuElipse(Me.components)
         Me.ClubsTableAdapter = New VeldaTor.playerdbDataSet3TableAdapters.clubsTableAdapter()
-        Me.Label4 = New System.Windows.Forms.Label()
+        Me.lblMinimise = New System.Windows.Forms.Label()
         Me.clubIconPanel.SuspendLayout()
         CType(Me.btnWafa, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.btnGreatOlympicsFC, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -478,18 +478,18 @@ Partial Class StartFrm
         Me.btnShowClubLogo.Textcolor = System.Drawing.Color.White
         Me.btnShowClubLogo.TextFont = New System.Drawing.Font("Microsoft Sans Serif", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         '
-        'Label1
+        'lblClose
         '
-        Me.Label1.AutoSize = True
-        Me.Label1.BackColor = System.Drawing.Color.Transparent
-        Me.Label1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Label1.Font = New System.Drawing.Font("Aileron SemiBold", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label1.Location = New System.Drawing.Point(760, 0)
-        Me.Label1.Name = "Label1"
-        Me.Label1.Size = New System.Drawing.Size(20, 23)
-        Me.Label1.TabIndex = 3
-        Me.Label1.Text = "x"
+        Me.lblClose.AutoSize = True
+        Me.lblClose.BackColor = System.Drawing.Color.Transparent
+        Me.lblClose.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lblClose.Font = New System.Drawing.Font("Aileron SemiBold", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblClose.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.lblClose.Location = New System.Drawing.Point(760, 0)
+        Me.lblClose.Name = "lblClose"
+        Me.lblClose.Size = New System.Drawing.Size(20, 23)
+        Me.lblClose.TabIndex = 3
+        Me.lblClose.Text = "x"
         '
         'BunifuElipse2
         '
@@ -527,19 +527,19 @@ Partial Class StartFrm
         '
         Me.ClubsTableAdapter.ClearBeforeFill = True
         '
-        'Label4
+        'lblMinimise
         '
-        Me.Label4.AutoSize = True
-        Me.Label4.BackColor = System.Drawing.Color.Transparent
-        Me.Label4.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.Label4.Font = New System.Drawing.Font("Arial Black", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Label4.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
-        Me.Label4.Location = New System.Drawing.Point(736, -8)
-        Me.Label4.Name = "Label4"
-        Me.Label4.Size = New System.Drawing.Size(22, 27)
-        Me.Label4.TabIndex = 3
-        Me.Label4.Text = "_"
-        Me.Label4.TextAlign = System.Drawing.ContentAlignment.BottomCenter
+        Me.lblMinimise.AutoSize = True
+        Me.lblMinimise.BackColor = System.Drawing.Color.Transparent
+        Me.lblMinimise.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.lblMinimise.Font = New System.Drawing.Font("Arial Black", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblMinimise.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.lblMinimise.Location = New System.Drawing.Point(736, -8)
+        Me.lblMinimise.Name = "lblMinimise"
+        Me.lblMinimise.Size = New System.Drawing.Size(22, 27)
+        Me.lblMinimise.TabIndex = 3
+        Me.lblMinimise.Text = "_"
+        Me.lblMinimise.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         '
         'StartFrm
         '
@@ -552,8 +552,8 @@ Partial Class StartFrm
         Me.Controls.Add(Me.PictureBox2)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.clubListPanel)
-        Me.Controls.Add(Me.Label4)
-        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.lblMinimise)
+        Me.Controls.Add(Me.lblClose)
         Me.Controls.Add(Me.clubIconPanel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
@@ -596,7 +596,7 @@ Partial Class StartFrm
     Friend WithEvents PictureBox2 As PictureBox
     Friend WithEvents clubIconPanel As Panel
     Friend WithEvents btnAduanaStars As Bunifu.Framework.UI.BunifuImageButton
-    Friend WithEvents Label1 As Label
+    Friend WithEvents lblClose As Label
     Friend WithEvents BunifuElipse2 As Bunifu.Framework.UI.BunifuElipse
     Friend WithEvents btnAsanteKotoko As Bunifu.Framework.UI.BunifuImageButton
     Friend WithEvents btnWafa As Bunifu.Framework.UI.BunifuImageButton
@@ -626,5 +626,5 @@ Partial Class StartFrm
     Friend WithEvents PlayerdbDataSet3 As playerdbDataSet3
     Friend WithEvents ClubsBindingSource As BindingSource
     Friend WithEvents ClubsTableAdapter As playerdbDataSet3TableAdapters.clubsTableAdapter
-    Friend WithEvents Label4 As Label
+    Friend WithEvents lblMinimise As Label
 End Class

@@ -6,7 +6,7 @@ Public Class StartFrm
 
     End Sub
 
-    Private Sub Label1_Click(sender As Object, e As EventArgs) Handles Label1.Click
+    Private Sub LblClose_Click(sender As Object, e As EventArgs) Handles lblClose.Click
         Me.Dispose()
         Me.Close()
     End Sub
@@ -54,7 +54,7 @@ Public Class StartFrm
     ''' <summary>
     ''' The window has no border, so this label stands in for the minimise box.
     ''' </summary>
-    Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label4.Click
+    Private Sub LblMinimise_Click(sender As Object, e As EventArgs) Handles lblMinimise.Click
         Me.WindowState = FormWindowState.Minimized
 
     End Sub

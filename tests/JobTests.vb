@@ -131,9 +131,9 @@ Public Class JobTests
     Public Sub WindowLabelsMinimiseAndClose()
         ' Not shown: with no window manager on a headless display, X keeps a shown window from minimising.
         Dim start As New StartFrm
-        Click(start.Label4)
+        Click(start.lblMinimise)
         Assert.Equal(FormWindowState.Minimized, start.WindowState)
-        Click(start.Label1)
+        Click(start.lblClose)
         Assert.True(start.IsDisposed)
     End Sub
 
