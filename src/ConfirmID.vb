@@ -11,7 +11,7 @@ Public Class ConfirmID
         ' Mono keeps a hidden dialog modal until its DialogResult is set.
         DialogResult = DialogResult.OK
 
-        Dim k As New RegisteredPlayersForm
-        k.Show()
+        Dim playersForm As New RegisteredPlayersForm
+        playersForm.Show()
     End Sub
 End Class

@@ -18,9 +18,9 @@ Public Class StartFrm
     Private Sub ClubLogo_Click(sender As Object, e As EventArgs) Handles btnAduanaStars.Click, btnAsanteKotoko.Click, btnBechemUnited.Click, btnTechimanElevenWonders.Click, btnHeartsOfOak.Click, btnGreatOlympicsFC.Click, btnKingFaisal.Click, btnLegonCities.Click, btnLibertyProfessionals.Click, btnEbusuaDwarfs.Click, btnMedeama.Click, btnElminaSharks.Click, btnWafa.Click, btnKarelaUnited.Click, btnInterAllies.Click, btnDreamsFC.Click, btnBerekumChelsea.Click, btnAshantiGold.Click
 
 
-        Dim f2 As New ConfirmID
-        f2.ShowDialog(Me)
-        f2.Dispose()
+        Dim confirmDialog As New ConfirmID
+        confirmDialog.ShowDialog(Me)
+        confirmDialog.Dispose()
     End Sub
 
     ''' <summary>
@@ -42,9 +42,9 @@ Public Class StartFrm
     End Sub
 
     Private Sub BtnProceed_Click(sender As Object, e As EventArgs) Handles btnProceed.Click
-        Dim form2 As New ConfirmID
-        form2.ShowDialog(Me)
-        form2.Dispose()
+        Dim confirmDialog As New ConfirmID
+        confirmDialog.ShowDialog(Me)
+        confirmDialog.Dispose()
     End Sub
 
     Private Sub CmbSelectClub_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmbSelectClub.SelectedIndexChanged
